@@ -13,9 +13,14 @@ Public Partial Class Form1
     End Sub
 
     Private Sub SelectDeviceButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectDeviceButton.Click
-        ' Accepts only whole numbers 0 to 32767. Empty or negative text throws in ToUInt16, and
-        ' values above 32767 throw in CShort, both before the control is called.
-        SelectDeviceEdit.Text = MS_I1.SMS_Select_Device(CShort(Convert.ToUInt16(DeviceNumberEdit1.Text)))
+        ' Accepts only whole numbers 0 to 32767. Empty or negative text fails in ToUInt16, and
+        ' values above 32767 fail in CShort, both before the control is called; the status bar
+        ' then shows that it was not done.
+        Try
+            SelectDeviceEdit.Text = MS_I1.SMS_Select_Device(CShort(Convert.ToUInt16(DeviceNumberEdit1.Text)))
+        Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is OverflowException
+            StatusBar1.Items(0).Text = "انجام نشد"
+        End Try
     End Sub
 
     Private Sub SendSMSTypeButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SendSMSTypeButton.Click
@@ -47,12 +52,16 @@ Public Partial Class Form1
         ' SelectedIndex is sent unchanged, so the zero-based list order is the delete type code,
         ' and -1 is sent when nothing is selected. The index text must parse as Int16 even when a
         ' type that is not by number is chosen.
-        If MS_I1.SMS_Delete(Convert.ToInt16(DelSMSEdit.Text), DelType_ComboBox.SelectedIndex) Then
-            StatusBar1.Items(0).Text = "با موفقیت انجام شد"
-        Else
-            StatusBar1.Items(0).Text = "انجام نشد"
+        Try
+            If MS_I1.SMS_Delete(Convert.ToInt16(DelSMSEdit.Text), DelType_ComboBox.SelectedIndex) Then
+                StatusBar1.Items(0).Text = "با موفقیت انجام شد"
+            Else
+                StatusBar1.Items(0).Text = "انجام نشد"
 
-        End If
+            End If
+        Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is OverflowException
+            StatusBar1.Items(0).Text = "انجام نشد"
+        End Try
 
     End Sub
 
@@ -66,7 +75,11 @@ Public Partial Class Form1
         Mi = " "
         ' Outputs are routed by argument position, not by name: syear fills the type box, S1 the
         ' center box, H the date box and Mi the text box.
-        MS_I1.R_SMS(True, Convert.ToInt16(smsindxedit.Text), S1, syear, MOB, H, Mi)
+        Try
+            MS_I1.R_SMS(True, Convert.ToInt16(smsindxedit.Text), S1, syear, MOB, H, Mi)
+        Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is OverflowException
+            StatusBar1.Items(0).Text = "انجام نشد"
+        End Try
 
         smstypeedit.Text = syear
         mobedit.Text = MOB
@@ -85,13 +98,17 @@ Public Partial Class Form1
     End Sub
 
     Private Sub SetDateTimeBitBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SetDateTimeBitBtn.Click
-        ' All six boxes must parse as Int16. One bad field throws before the control is called, so
-        ' nothing is sent.
-        If MS_I1.Set_GSM_Date_Time(Convert.ToInt16(yearedit.Text), Convert.ToInt16(monthedit.Text), Convert.ToInt16(dayedit.Text), Convert.ToInt16(houredit.Text), Convert.ToInt16(minedit.Text), Convert.ToInt16(secedit.Text)) Then
-            StatusBar1.Items(0).Text = "با موفقیت انجام شد"
-        Else
+        ' All six boxes must parse as Int16. One bad field fails before the control is called, so
+        ' nothing is sent and the status bar shows that it was not done.
+        Try
+            If MS_I1.Set_GSM_Date_Time(Convert.ToInt16(yearedit.Text), Convert.ToInt16(monthedit.Text), Convert.ToInt16(dayedit.Text), Convert.ToInt16(houredit.Text), Convert.ToInt16(minedit.Text), Convert.ToInt16(secedit.Text)) Then
+                StatusBar1.Items(0).Text = "با موفقیت انجام شد"
+            Else
+                StatusBar1.Items(0).Text = "انجام نشد"
+            End If
+        Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is OverflowException
             StatusBar1.Items(0).Text = "انجام نشد"
-        End If
+        End Try
 
     End Sub
 

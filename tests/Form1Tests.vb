@@ -135,6 +135,8 @@ Public Class Form1Tests
         Assert.Equal("سلام، جلسه فردا ساعت ده است", Read("readsmstextedit"))
         Click("R_SMSButton")
         Assert.Equal("REC READ", Read("smstypeedit"))
+        Click("R_SMSButton", "smsindxedit", "")
+        Assert.Equal(Refused, Status())
     End Sub
 
     <Fact>
@@ -154,7 +156,9 @@ Public Class Form1Tests
         types.SelectedIndex = 0
         Click("DelSMSButton", "DelSMSEdit", "2")
         Assert.Equal(Done, Status())
-        Click("DelSMSButton")
+        Click("DelSMSButton", "DelSMSEdit", "")
+        Assert.Equal(Refused, Status())
+        Click("DelSMSButton", "DelSMSEdit", "2")
         Assert.Equal(Refused, Status())
         Click("Send_SMS_Button", "SMS_Text_Edit", "Hello")
         types.SelectedIndex = 1
@@ -249,15 +253,18 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub EmptyDeviceNumberThrows()
-        Assert.Throws(Of FormatException)(Sub() SelectDevice(""))
+    Public Sub EmptyDeviceNumberIsRefused()
+        SelectDevice("")
+        Assert.Equal(Refused, Status())
+        Assert.Equal("", Read("SelectDeviceEdit"))
     End Sub
 
     <Fact>
-    Public Sub DateBoxNotANumberThrowsAndLeavesTheClock()
+    Public Sub DateBoxNotANumberIsRefusedAndLeavesTheClock()
         SelectDevice("0")
         Click("SetDateTimeBitBtn")
-        Assert.Throws(Of FormatException)(Sub() Click("SetDateTimeBitBtn", "yearedit", "x"))
+        Click("SetDateTimeBitBtn", "yearedit", "x")
+        Assert.Equal(Refused, Status())
         Click("R_Date_TimeButton")
         Assert.StartsWith("17/10/12,17:17:", Read("GDateTimeTextBox"))
     End Sub
