@@ -117,15 +117,15 @@ Partial Class Form1
         Me.SearchDevicesButton = New System.Windows.Forms.Button
         Me.Label4 = New System.Windows.Forms.Label
         Me.NumberOfDevicesEdit = New System.Windows.Forms.TextBox
-        Me.SoftVerutton1 = New System.Windows.Forms.Button
+        Me.SoftVerButton1 = New System.Windows.Forms.Button
         Me.Label3 = New System.Windows.Forms.Label
         Me.SoftVerEdit1 = New System.Windows.Forms.TextBox
         Me.SendCMDButton = New System.Windows.Forms.Button
         Me.Label1 = New System.Windows.Forms.Label
         Me.SCMD_DataEdit = New System.Windows.Forms.TextBox
         Me.MS_I1 = New AxMS_SMS.AxMS_SMS_BAN
-        Me.button13 = New System.Windows.Forms.Button
-        Me.button14 = New System.Windows.Forms.Button
+        Me.GSM_OFF_Button = New System.Windows.Forms.Button
+        Me.GSM_ON_Button = New System.Windows.Forms.Button
         Me.GroupBox13.SuspendLayout()
         Me.StatusBar1.SuspendLayout()
         Me.GroupBox14.SuspendLayout()
@@ -975,7 +975,7 @@ Partial Class Form1
         Me.GroupBox1.Controls.Add(Me.SearchDevicesButton)
         Me.GroupBox1.Controls.Add(Me.Label4)
         Me.GroupBox1.Controls.Add(Me.NumberOfDevicesEdit)
-        Me.GroupBox1.Controls.Add(Me.SoftVerutton1)
+        Me.GroupBox1.Controls.Add(Me.SoftVerButton1)
         Me.GroupBox1.Controls.Add(Me.Label3)
         Me.GroupBox1.Controls.Add(Me.SoftVerEdit1)
         Me.GroupBox1.Controls.Add(Me.SendCMDButton)
@@ -1055,14 +1055,14 @@ Partial Class Form1
         Me.NumberOfDevicesEdit.Size = New System.Drawing.Size(57, 20)
         Me.NumberOfDevicesEdit.TabIndex = 9
         '
-        'SoftVerutton1
+        'SoftVerButton1
         '
-        Me.SoftVerutton1.Location = New System.Drawing.Point(2, 44)
-        Me.SoftVerutton1.Name = "SoftVerutton1"
-        Me.SoftVerutton1.Size = New System.Drawing.Size(49, 27)
-        Me.SoftVerutton1.TabIndex = 8
-        Me.SoftVerutton1.Text = "نسخه"
-        Me.SoftVerutton1.UseVisualStyleBackColor = True
+        Me.SoftVerButton1.Location = New System.Drawing.Point(2, 44)
+        Me.SoftVerButton1.Name = "SoftVerButton1"
+        Me.SoftVerButton1.Size = New System.Drawing.Size(49, 27)
+        Me.SoftVerButton1.TabIndex = 8
+        Me.SoftVerButton1.Text = "نسخه"
+        Me.SoftVerButton1.UseVisualStyleBackColor = True
         '
         'Label3
         '
@@ -1113,31 +1113,31 @@ Partial Class Form1
         Me.MS_I1.Size = New System.Drawing.Size(260, 45)
         Me.MS_I1.TabIndex = 36
         '
-        'button13
+        'GSM_OFF_Button
         '
-        Me.button13.Location = New System.Drawing.Point(653, 379)
-        Me.button13.Name = "button13"
-        Me.button13.Size = New System.Drawing.Size(172, 34)
-        Me.button13.TabIndex = 75
-        Me.button13.Text = "GSM OFF"
-        Me.button13.UseVisualStyleBackColor = True
+        Me.GSM_OFF_Button.Location = New System.Drawing.Point(653, 379)
+        Me.GSM_OFF_Button.Name = "GSM_OFF_Button"
+        Me.GSM_OFF_Button.Size = New System.Drawing.Size(172, 34)
+        Me.GSM_OFF_Button.TabIndex = 75
+        Me.GSM_OFF_Button.Text = "GSM OFF"
+        Me.GSM_OFF_Button.UseVisualStyleBackColor = True
         '
-        'button14
+        'GSM_ON_Button
         '
-        Me.button14.Location = New System.Drawing.Point(460, 379)
-        Me.button14.Name = "button14"
-        Me.button14.Size = New System.Drawing.Size(169, 34)
-        Me.button14.TabIndex = 76
-        Me.button14.Text = "GSM ON"
-        Me.button14.UseVisualStyleBackColor = True
+        Me.GSM_ON_Button.Location = New System.Drawing.Point(460, 379)
+        Me.GSM_ON_Button.Name = "GSM_ON_Button"
+        Me.GSM_ON_Button.Size = New System.Drawing.Size(169, 34)
+        Me.GSM_ON_Button.TabIndex = 76
+        Me.GSM_ON_Button.Text = "GSM ON"
+        Me.GSM_ON_Button.UseVisualStyleBackColor = True
         '
         'Form1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(1027, 459)
-        Me.Controls.Add(Me.button13)
-        Me.Controls.Add(Me.button14)
+        Me.Controls.Add(Me.GSM_OFF_Button)
+        Me.Controls.Add(Me.GSM_ON_Button)
         Me.Controls.Add(Me.MS_I1)
         Me.Controls.Add(Me.GroupBox13)
         Me.Controls.Add(Me.StatusBar1)
@@ -1285,13 +1285,13 @@ Partial Class Form1
     Friend WithEvents SearchDevicesButton As System.Windows.Forms.Button
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents NumberOfDevicesEdit As System.Windows.Forms.TextBox
-    Friend WithEvents SoftVerutton1 As System.Windows.Forms.Button
+    Friend WithEvents SoftVerButton1 As System.Windows.Forms.Button
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents SoftVerEdit1 As System.Windows.Forms.TextBox
     Friend WithEvents SendCMDButton As System.Windows.Forms.Button
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents SCMD_DataEdit As System.Windows.Forms.TextBox
     Friend WithEvents MS_I1 As AxMS_SMS.AxMS_SMS_BAN
-    Private WithEvents button13 As System.Windows.Forms.Button
-    Private WithEvents button14 As System.Windows.Forms.Button
+    Private WithEvents GSM_OFF_Button As System.Windows.Forms.Button
+    Private WithEvents GSM_ON_Button As System.Windows.Forms.Button
 End Class

@@ -4,7 +4,7 @@ Public Partial Class Form1
         SCMD_DataEdit.Text = MS_I1.SMS_Dev_INFO
     End Sub
 
-    Private Sub SoftVerutton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SoftVerutton1.Click
+    Private Sub SoftVerButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SoftVerButton1.Click
         SoftVerEdit1.Text = MS_I1.SMS_Soft_Ver
     End Sub
 
@@ -180,11 +180,11 @@ Public Partial Class Form1
 
     End Sub
 
-    Private Sub button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button13.Click
+    Private Sub GSM_OFF_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GSM_OFF_Button.Click
         MS_I1.GSM_OFF()
     End Sub
 
-    Private Sub button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button14.Click
+    Private Sub GSM_ON_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GSM_ON_Button.Click
         MS_I1.GSM_ON()
     End Sub
 End Class

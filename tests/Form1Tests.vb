@@ -55,7 +55,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub SoftwareVersion()
         SelectDevice("1")
-        Click("SoftVerutton1")
+        Click("SoftVerButton1")
         Assert.Equal("SW 5.2.1", Read("SoftVerEdit1"))
     End Sub
 
@@ -227,7 +227,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub GsmOffStopsSignalSendAndDial()
         SelectDevice("0")
-        Click("button13")
+        Click("GSM_OFF_Button")
         Click("Modem_Ready_Button")
         Assert.False(Checked("ModemReadyCheckBox"))
         Click("SignalBitBtn")
@@ -239,8 +239,8 @@ Public Class Form1Tests
     <Fact>
     Public Sub GsmOnMakesTheModemReadyAgain()
         SelectDevice("0")
-        Click("button13")
-        Click("button14")
+        Click("GSM_OFF_Button")
+        Click("GSM_ON_Button")
         Click("Modem_Ready_Button")
         Assert.True(Checked("ModemReadyCheckBox"))
     End Sub
