@@ -35,16 +35,16 @@ Public Partial Class Form1
     End Sub
 
     Private Sub DialButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DialButton.Click
-        Dim W1 As String
-        W1 = " "
-        If MS_I1.GSM_Dial_NO(Dial_Code_Edit.Text, DialEdit.Text, W1) Then
+        Dim reply As String
+        reply = " "
+        If MS_I1.GSM_Dial_NO(Dial_Code_Edit.Text, DialEdit.Text, reply) Then
             StatusBar1.Items(0).Text = "با موفقیت انجام شد"
         Else
             StatusBar1.Items(0).Text = "انجام نشد"
         End If
-        ' W1 is appended after either outcome, so whatever the control leaves in it shows beside
-        ' the result.
-        StatusBar1.Items(0).Text = StatusBar1.Items(0).Text & "     " & W1
+        ' The reply is appended after either outcome, so whatever the control leaves in it shows
+        ' beside the result.
+        StatusBar1.Items(0).Text = StatusBar1.Items(0).Text & "     " & reply
 
     End Sub
 
@@ -66,26 +66,24 @@ Public Partial Class Form1
     End Sub
 
     Private Sub R_SMSButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles R_SMSButton.Click
-        Dim S1, syear, MOB As String
-        Dim H, Mi As String
-        S1 = " "
-        syear = " "
+        Dim center, smsType, MOB As String
+        Dim smsDate, smsText As String
+        center = " "
+        smsType = " "
         MOB = " "
-        H = " "
-        Mi = " "
-        ' Outputs are routed by argument position, not by name: syear fills the type box, S1 the
-        ' center box, H the date box and Mi the text box.
+        smsDate = " "
+        smsText = " "
         Try
-            MS_I1.R_SMS(True, Convert.ToInt16(smsindxedit.Text), S1, syear, MOB, H, Mi)
+            MS_I1.R_SMS(True, Convert.ToInt16(smsindxedit.Text), center, smsType, MOB, smsDate, smsText)
         Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is OverflowException
             StatusBar1.Items(0).Text = "انجام نشد"
         End Try
 
-        smstypeedit.Text = syear
+        smstypeedit.Text = smsType
         mobedit.Text = MOB
-        smscenter.Text = S1
-        smsdateedit.Text = H
-        readsmstextedit.Text = Mi
+        smscenter.Text = center
+        smsdateedit.Text = smsDate
+        readsmstextedit.Text = smsText
     End Sub
 
     Private Sub Send_SMS_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Send_SMS_Button.Click
@@ -131,11 +129,11 @@ Public Partial Class Form1
     End Sub
 
     Private Sub R_charge_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles R_charge_Button.Click
-        Dim x1, x2 As Integer
-        If MS_I1.SMS_Battery(x1, x2) Then
+        Dim percent, voltage As Integer
+        If MS_I1.SMS_Battery(percent, voltage) Then
             StatusBar1.Items(0).Text = "با موفقیت انجام شد"
-            R_Percent_Edit.Text = Convert.ToString(x1)
-            R_Volte_Edit.Text = Convert.ToString(x2)
+            R_Percent_Edit.Text = Convert.ToString(percent)
+            R_Volte_Edit.Text = Convert.ToString(voltage)
         Else
             StatusBar1.Items(0).Text = "انجام نشد"
 
@@ -144,14 +142,14 @@ Public Partial Class Form1
     End Sub
 
     Private Sub Charge_Status_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Charge_Status_Button.Click
-        Dim Charer As Short
-        If MS_I1.SMS_Bat_charging(Charer) Then
+        Dim chargeStatus As Short
+        If MS_I1.SMS_Bat_charging(chargeStatus) Then
             StatusBar1.Items(0).Text = "با موفقیت انجام شد"
             ' Only 1 and 0 move the selection. Any other value leaves the radios as they were.
-            If Charer = 1 Then
+            If chargeStatus = 1 Then
                 SharghRadioButton.Checked = True
             End If
-            If Charer = 0 Then
+            If chargeStatus = 0 Then
                 NoSharghRadioButton.Checked = True
             End If
         Else
